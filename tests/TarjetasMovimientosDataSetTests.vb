@@ -39,8 +39,9 @@ Public Class TarjetasMovimientosDataSetTests
 
     <Fact>
     Public Sub RecordsMovementsAndRefusesMissingOrRepeated()
-        Dim table = ConDosMovimientos().TarjetasMovimientos
-        Assert.Equal(2, table.Count)
+        Dim ds = ConDosMovimientos()
+        TieneLosDos(ds)
+        Dim table = ds.TarjetasMovimientos
         Dim sinLote = table.NewTarjetasMovimientosRow()
         sinLote.CajaMovimientoId = Guid.NewGuid()
         sinLote.TarjetaId = 1
